@@ -1,0 +1,382 @@
+Partial Public Class Pocetna
+
+    ''' <summary>
+    ''' Windows Forms and the file dialogs used here need a single-threaded apartment. Without this
+    ''' attribute, ShowDialog on the open and save dialogs throws.
+    ''' </summary>
+    <STAThread()> _
+    Public Shared Sub Main()
+        Application.Run(New Pocetna())
+    End Sub
+    Public Sub New()
+
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    ''' <summary>
+    ''' Setting SelectedIndex from code does not raise TabControl1.Click, so each menu handler
+    ''' switches the visible control and calls proracun itself. Mode 1 is the total response, 2 the
+    ''' transient and 3 the steady-state, in the same order as the menu items and tabs.
+    ''' </summary>
+    Private Sub mnuGrafikUkupnogOdgovora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGrafikUkupnogOdgovora.Click
+        Me.TabControl1.SelectedIndex = 0
+        Me.pctGrafik.Visible = True
+        Me.txtRezultati.Visible = False
+        proracun(1)
+    End Sub
+    Private Sub mnuGrafikProlaznogOdgovora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGrafikProlaznogOdgovora.Click
+        Me.TabControl1.SelectedIndex = 1
+        Me.pctGrafik.Visible = True
+        Me.txtRezultati.Visible = False
+        proracun(2)
+    End Sub
+    Private Sub mnuGrafikUstaljenogOdgovora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGrafikUstaljenogOdgovora.Click
+        Me.TabControl1.SelectedIndex = 2
+        Me.pctGrafik.Visible = True
+        Me.txtRezultati.Visible = False
+        proracun(3)
+    End Sub
+    ''' <summary>
+    ''' The results view reuses mode 1, the total response. Only the visible control differs from
+    ''' the first tab.
+    ''' </summary>
+    Private Sub mnuRezultatiProracuna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRezultatiProracuna.Click
+        Me.TabControl1.SelectedIndex = 3
+        Me.pctGrafik.Visible = False
+        Me.txtRezultati.Visible = True
+        proracun(1)
+    End Sub
+
+    ''' <summary>
+    ''' This runs only when the tab strip is clicked. The four checks are separate, but only one tab
+    ''' can be selected, so proracun runs once per click.
+    ''' </summary>
+    Private Sub TabControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.Click
+        If Me.TabControl1.SelectedTab Is TabPage1 Then
+            Me.pctGrafik.Visible = True
+            Me.txtRezultati.Visible = False
+            proracun(1)
+        End If
+        If Me.TabControl1.SelectedTab Is TabPage2 Then
+            Me.pctGrafik.Visible = True
+            Me.txtRezultati.Visible = False
+            proracun(2)
+        End If
+        If Me.TabControl1.SelectedTab Is TabPage3 Then
+            Me.pctGrafik.Visible = True
+            Me.txtRezultati.Visible = False
+            proracun(3)
+        End If
+        If Me.TabControl1.SelectedTab Is TabPage4 Then
+            Me.pctGrafik.Visible = False
+            Me.txtRezultati.Visible = True
+            proracun(1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Every repaint of the form reruns proracun with the mode kept in Ulaz.kontrola.
+    ''' </summary>
+    Private Sub Pocetna_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+        proracun(Ulaz.kontrola)
+    End Sub
+
+    ''' <summary>
+    ''' This checks all nine inputs and reports the outcome through Ulaz.odgovorTextualnihPolja.
+    ''' Total time and step must both be positive, and the total must be strictly greater than the
+    ''' step: 100 and 0.1 pass, while 0.1 and 0.1 fail. Mass and stiffness must be positive.
+    ''' Damping, the initial conditions and the force may be zero or negative.
+    ''' </summary>
+    Public Sub uzimanjePodatakaIzTextualnihPolja(ByRef pitanje As Boolean)
+        ' AndAlso stops at the first failed test. The IsNumeric checks must therefore stay ahead
+        ' of the comparisons that turn the text into numbers. Reordering them lets non-numeric
+        ' text throw instead of reaching the error message.
+        If IsNumeric(Me.txtMasa.Text) = True AndAlso IsNumeric(Me.txtKrutost.Text) = True _
+        AndAlso IsNumeric(Me.txtPrigusenje.Text) = True AndAlso IsNumeric(Me.txtPocetnoPomeranje.Text) = True _
+        AndAlso IsNumeric(Me.txtPocetnaBrzina.Text) = True AndAlso IsNumeric(Me.txtFo.Text) = True _
+        AndAlso IsNumeric(Me.txtOmegaSile.Text) = True AndAlso IsNumeric(Me.txtUkupnoVreme.Text) = True _
+        AndAlso IsNumeric(Me.txtInkrementVremena.Text) = True AndAlso Me.txtUkupnoVreme.Text > 0 _
+        AndAlso Me.txtInkrementVremena.Text > 0 AndAlso CDbl(Me.txtUkupnoVreme.Text) > CDbl(Me.txtInkrementVremena.Text) _
+        AndAlso Me.txtMasa.Text > 0 AndAlso Me.txtKrutost.Text > 0 Then
+            Ulaz.odgovorTextualnihPolja = True
+        Else
+            ' The plot area is cleared before the message, so no old curve stays next to invalid
+            ' inputs.
+            Me.pctGrafik.CreateGraphics.Clear(Color.White)
+            MessageBox.Show("Greska u unosu podataka vezanih za pocetne podatke proracuna!", "Greska!")
+            Ulaz.odgovorTextualnihPolja = False
+        End If
+    End Sub
+
+    Private Sub mnuOtvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOtvori.Click
+        Try
+
+            ' Inputs are checked before the dialog opens, so a form holding invalid values cannot
+            ' load a file.
+            Me.uzimanjePodatakaIzTextualnihPolja(Ulaz.odgovorTextualnihPolja)
+
+            If Ulaz.odgovorTextualnihPolja = True Then
+
+                ' Inputs stay disabled while the dialog is open. The Finally block below enables
+                ' them again on every path, including Exit Try and a failed read.
+                Me.txtMasa.Enabled = False
+                Me.txtKrutost.Enabled = False
+                Me.txtPrigusenje.Enabled = False
+                Me.txtPocetnoPomeranje.Enabled = False
+                Me.txtPocetnaBrzina.Enabled = False
+                Me.txtFo.Enabled = False
+                Me.txtOmegaSile.Enabled = False
+                Me.txtUkupnoVreme.Enabled = False
+                Me.txtInkrementVremena.Enabled = False
+
+                Me.OpenFileDialog1.Filter = "SDOF (*.sdof)|*.sdof"
+                Me.OpenFileDialog1.ShowDialog()
+
+                Dim dodatniTekst As String
+                dodatniTekst = ""
+
+                ' An empty file name leaves the block without reading anything. Exit Try still
+                ' runs the Finally block.
+                Try
+                    '
+                    If Me.OpenFileDialog1.FileName = "" Then
+                        Exit Try
+                    Else
+                        FileOpen(1, Me.OpenFileDialog1.FileName, OpenMode.Input, OpenAccess.Default)
+                    End If
+                    '
+                    Me.txtMasa.Text = LineInput(1)
+                    Me.txtKrutost.Text = LineInput(1)
+                    Me.txtPrigusenje.Text = LineInput(1)
+                    Me.txtPocetnoPomeranje.Text = LineInput(1)
+                    Me.txtPocetnaBrzina.Text = LineInput(1)
+                    Me.txtFo.Text = LineInput(1)
+                    Me.txtOmegaSile.Text = LineInput(1)
+                    Me.txtUkupnoVreme.Text = LineInput(1)
+                    Me.txtInkrementVremena.Text = LineInput(1)
+                    FileClose(1)
+                    '
+                Catch
+
+                Finally
+                    Me.txtMasa.Enabled = True
+                    Me.txtKrutost.Enabled = True
+                    Me.txtPrigusenje.Enabled = True
+                    Me.txtPocetnoPomeranje.Enabled = True
+                    Me.txtPocetnaBrzina.Enabled = True
+                    Me.txtFo.Enabled = True
+                    Me.txtOmegaSile.Enabled = True
+                    Me.txtUkupnoVreme.Enabled = True
+                    Me.txtInkrementVremena.Enabled = True
+                    ' This second close covers an exception that skipped the close inside the Try.
+                    ' File number 1 is also used by both save handlers.
+                    FileClose(1)
+                End Try
+
+            Else
+                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+            End If
+
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub mnuSnimiPocetneVrednosti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSnimiPocetneVrednosti.Click
+        Try
+
+            Me.uzimanjePodatakaIzTextualnihPolja(Ulaz.odgovorTextualnihPolja)
+
+            If Ulaz.odgovorTextualnihPolja = True Then
+
+                Me.txtMasa.Enabled = False
+                Me.txtKrutost.Enabled = False
+                Me.txtPrigusenje.Enabled = False
+                Me.txtPocetnoPomeranje.Enabled = False
+                Me.txtPocetnaBrzina.Enabled = False
+                Me.txtFo.Enabled = False
+                Me.txtOmegaSile.Enabled = False
+                Me.txtUkupnoVreme.Enabled = False
+                Me.txtInkrementVremena.Enabled = False
+
+                Me.SaveFileDialog1.Filter = "SDOF (*.sdof)|*.sdof"
+                ' This is the suggested name shown in the dialog, and the user can change it.
+                Me.SaveFileDialog1.FileName = "Proracun 01"
+                Me.SaveFileDialog1.ShowDialog()
+
+                Try
+
+                    If Me.SaveFileDialog1.FileName = "" Then
+                        Exit Try
+                    Else
+                        FileOpen(1, Me.SaveFileDialog1.FileName, OpenMode.Output, OpenAccess.Default)
+                    End If
+
+                    ' These nine lines, in this order, are the .sdof layout that mnuOtvori_Click
+                    ' reads back line by line. Change both together.
+                    PrintLine(1, Me.txtMasa.Text)
+                    PrintLine(1, Me.txtKrutost.Text)
+                    PrintLine(1, Me.txtPrigusenje.Text)
+                    PrintLine(1, Me.txtPocetnoPomeranje.Text)
+                    PrintLine(1, Me.txtPocetnaBrzina.Text)
+                    PrintLine(1, Me.txtFo.Text)
+                    PrintLine(1, Me.txtOmegaSile.Text)
+                    PrintLine(1, Me.txtUkupnoVreme.Text)
+                    PrintLine(1, Me.txtInkrementVremena.Text)
+                    FileClose(1)
+
+                Catch
+
+                Finally
+                    Me.txtMasa.Enabled = True
+                    Me.txtKrutost.Enabled = True
+                    Me.txtPrigusenje.Enabled = True
+                    Me.txtPocetnoPomeranje.Enabled = True
+                    Me.txtPocetnaBrzina.Enabled = True
+                    Me.txtFo.Enabled = True
+                    Me.txtOmegaSile.Enabled = True
+                    Me.txtUkupnoVreme.Enabled = True
+                    Me.txtInkrementVremena.Enabled = True
+                    FileClose(1)
+                End Try
+
+            Else
+                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+            End If
+
+        Catch
+
+        End Try
+    End Sub
+
+    Private Sub mnuSnimiRezultateProracuna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSnimiRezultateProracuna.Click
+        Try
+
+            Me.uzimanjePodatakaIzTextualnihPolja(Ulaz.odgovorTextualnihPolja)
+
+            If Ulaz.odgovorTextualnihPolja = True Then
+
+                Me.txtMasa.Enabled = False
+                Me.txtKrutost.Enabled = False
+                Me.txtPrigusenje.Enabled = False
+                Me.txtPocetnoPomeranje.Enabled = False
+                Me.txtPocetnaBrzina.Enabled = False
+                Me.txtFo.Enabled = False
+                Me.txtOmegaSile.Enabled = False
+                Me.txtUkupnoVreme.Enabled = False
+                Me.txtInkrementVremena.Enabled = False
+
+                ' This writes whatever txtRezultati currently shows. No calculation is run here.
+                Me.SaveFileDialog1.Filter = "Textualna datoteka (*.txt)|*.txt"
+                Me.SaveFileDialog1.FileName = "Rezultati proracuna 01"
+                Me.SaveFileDialog1.ShowDialog()
+
+                Try
+
+                    If Me.SaveFileDialog1.FileName = "" Then
+                        Exit Try
+                    Else
+                        FileOpen(1, Me.SaveFileDialog1.FileName, OpenMode.Output, OpenAccess.Default)
+                    End If
+
+                    PrintLine(1, Me.txtRezultati.Text)
+                    FileClose(1)
+
+                Catch
+
+                Finally
+                    Me.txtMasa.Enabled = True
+                    Me.txtKrutost.Enabled = True
+                    Me.txtPrigusenje.Enabled = True
+                    Me.txtPocetnoPomeranje.Enabled = True
+                    Me.txtPocetnaBrzina.Enabled = True
+                    Me.txtFo.Enabled = True
+                    Me.txtOmegaSile.Enabled = True
+                    Me.txtUkupnoVreme.Enabled = True
+                    Me.txtInkrementVremena.Enabled = True
+                    FileClose(1)
+                End Try
+
+            Else
+                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+            End If
+
+        Catch
+
+        End Try
+    End Sub
+
+    Private Sub mnuSnimiGrafik_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSnimiGrafik.Click
+        Try
+
+            Me.uzimanjePodatakaIzTextualnihPolja(Ulaz.odgovorTextualnihPolja)
+
+            If Ulaz.odgovorTextualnihPolja = True Then
+
+                Me.txtMasa.Enabled = False
+                Me.txtKrutost.Enabled = False
+                Me.txtPrigusenje.Enabled = False
+                Me.txtPocetnoPomeranje.Enabled = False
+                Me.txtPocetnaBrzina.Enabled = False
+                Me.txtFo.Enabled = False
+                Me.txtOmegaSile.Enabled = False
+                Me.txtUkupnoVreme.Enabled = False
+                Me.txtInkrementVremena.Enabled = False
+
+                Me.SaveFileDialog1.Filter = "JPG (*.jpg)|*.jpg | JPEG (*.jpeg)|*.jpeg"
+                Me.SaveFileDialog1.FileName = "Grafik 01"
+                Me.SaveFileDialog1.ShowDialog()
+
+                Try
+
+                    If Me.SaveFileDialog1.FileName = "" Then
+                        Exit Try
+                    Else
+                        Me.pctGrafik.Image.Save(Me.SaveFileDialog1.FileName)
+                    End If
+
+                Catch
+
+                Finally
+                    Me.txtMasa.Enabled = True
+                    Me.txtKrutost.Enabled = True
+                    Me.txtPrigusenje.Enabled = True
+                    Me.txtPocetnoPomeranje.Enabled = True
+                    Me.txtPocetnaBrzina.Enabled = True
+                    Me.txtFo.Enabled = True
+                    Me.txtOmegaSile.Enabled = True
+                    Me.txtUkupnoVreme.Enabled = True
+                    Me.txtInkrementVremena.Enabled = True
+                End Try
+
+            Else
+                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+            End If
+
+        Catch
+
+        End Try
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        ' End stops the program at once without raising Closing, so Pocetna_Closing does not ask a
+        ' second time.
+        If MessageBox.Show("izlaz iz programa?", "Izlaz?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            End
+        End If
+    End Sub
+
+    Private Sub Pocetna_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' Answering No keeps the form open; Yes lets it close.
+        If MessageBox.Show("izlaz iz programa?", "Izlaz?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            e.Cancel = True
+        End If
+    End Sub
+End Class
