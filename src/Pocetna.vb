@@ -88,6 +88,112 @@ Partial Public Class Pocetna
     End Sub
 
     ''' <summary>
+    ''' This computes the response chosen by the mode (1 total, 2 transient, 3 steady-state) of
+    ''' m x'' + c x' + k x = Fo sin(Omega t), x(0) = xo, x'(0) = vo, in closed form, at t = 0, dt,
+    ''' 2dt, ... up to the total time. It draws the response into pctGrafik.Image and writes the
+    ''' samples to txtRezultati. k and Fo are entered in kN, so both are turned into N here.
+    ''' </summary>
+    Private Sub proracun(ByVal rezim As Integer)
+        ' Inputs that have failed the check are not checked again. Otherwise the repaint that
+        ' follows the error message, or the one that Mono runs inside a click before the click's
+        ' own call, would show the message again at once. The old curve goes before the check, so
+        ' it does not come back beside the error message.
+        Static neispravniUnos As String = Nothing
+        Dim unos As String = Me.txtMasa.Text & vbTab & Me.txtKrutost.Text & vbTab & Me.txtPrigusenje.Text _
+            & vbTab & Me.txtPocetnoPomeranje.Text & vbTab & Me.txtPocetnaBrzina.Text & vbTab & Me.txtFo.Text _
+            & vbTab & Me.txtOmegaSile.Text & vbTab & Me.txtUkupnoVreme.Text & vbTab & Me.txtInkrementVremena.Text
+        If unos = neispravniUnos Then Exit Sub
+        Ulaz.kontrola = rezim
+        Me.pctGrafik.Image = Nothing
+        neispravniUnos = unos
+        Me.uzimanjePodatakaIzTextualnihPolja(Ulaz.odgovorTextualnihPolja)
+        If Ulaz.odgovorTextualnihPolja = False Then Exit Sub
+        neispravniUnos = Nothing
+
+        Dim m As Double = CDbl(Me.txtMasa.Text)
+        Dim k As Double = CDbl(Me.txtKrutost.Text) * 1000
+        Dim c As Double = CDbl(Me.txtPrigusenje.Text)
+        Dim xo As Double = CDbl(Me.txtPocetnoPomeranje.Text)
+        Dim vo As Double = CDbl(Me.txtPocetnaBrzina.Text)
+        Dim Fo As Double = CDbl(Me.txtFo.Text) * 1000
+        Dim omegaSile As Double = CDbl(Me.txtOmegaSile.Text)
+        Dim ukupnoVreme As Double = CDbl(Me.txtUkupnoVreme.Text)
+        Dim inkrement As Double = CDbl(Me.txtInkrementVremena.Text)
+
+        ' Steady-state: xp(t) = amplituda sin(omegaSile t - fi).
+        Dim omega As Double = Math.Sqrt(k / m)
+        Dim zeta As Double = c / (2 * m * omega)
+        Dim r As Double = omegaSile / omega
+        Dim amplituda As Double = (Fo / k) / Math.Sqrt((1 - r ^ 2) ^ 2 + (2 * zeta * r) ^ 2)
+        Dim fi As Double = Math.Atan2(2 * zeta * r, 1 - r ^ 2)
+
+        ' Transient: the free response that takes what xp(0) and xp'(0) leave of xo and vo, so
+        ' the total response meets both initial conditions. Damping may be zero or negative.
+        Dim xh0 As Double = xo + amplituda * Math.Sin(fi)
+        Dim vh0 As Double = vo - amplituda * omegaSile * Math.Cos(fi)
+        Dim prolazni As Func(Of Double, Double)
+        If Math.Abs(zeta) < 1 Then
+            Dim omegaD As Double = omega * Math.Sqrt(1 - zeta ^ 2)
+            prolazni = Function(vreme) Math.Exp(-zeta * omega * vreme) * (xh0 * Math.Cos(omegaD * vreme) _
+                + (vh0 + zeta * omega * xh0) / omegaD * Math.Sin(omegaD * vreme))
+        ElseIf Math.Abs(zeta) = 1 Then
+            prolazni = Function(vreme) Math.Exp(-zeta * omega * vreme) * (xh0 + (vh0 + zeta * omega * xh0) * vreme)
+        Else
+            Dim s1 As Double = omega * (-zeta + Math.Sqrt(zeta ^ 2 - 1))
+            Dim s2 As Double = omega * (-zeta - Math.Sqrt(zeta ^ 2 - 1))
+            Dim c1 As Double = (vh0 - s2 * xh0) / (s1 - s2)
+            prolazni = Function(vreme) c1 * Math.Exp(s1 * vreme) + (xh0 - c1) * Math.Exp(s2 * vreme)
+        End If
+
+        ' Each sample is i * inkrement, so the error of the step does not add up over the samples.
+        Dim brojKoraka As Integer = CInt(Math.Floor(ukupnoVreme / inkrement + 0.000000001))
+        Dim x(brojKoraka) As Double
+        Dim tekst As New System.Text.StringBuilder("t [s]" & vbTab & "x [m]" & vbCrLf)
+        Ulaz.trenutnoNajveciX = 0.0
+        Ulaz.vremeTrenutnoNajvecegX = 0.0
+        For i As Integer = 0 To brojKoraka
+            Dim t As Double = i * inkrement
+            Select Case rezim
+                Case 1
+                    x(i) = prolazni(t) + amplituda * Math.Sin(omegaSile * t - fi)
+                Case 2
+                    x(i) = prolazni(t)
+                Case Else
+                    x(i) = amplituda * Math.Sin(omegaSile * t - fi)
+            End Select
+            If Math.Abs(x(i)) > Ulaz.trenutnoNajveciX Then
+                Ulaz.trenutnoNajveciX = Math.Abs(x(i))
+                Ulaz.vremeTrenutnoNajvecegX = t
+            End If
+            tekst.Append(Format(t, "G6") & vbTab & Format(x(i), "G6") & vbCrLf)
+        Next
+        Dim najveci As String = "Najveci |x| = " & Format(Ulaz.trenutnoNajveciX, "G6") & " m, t = " _
+            & Format(Ulaz.vremeTrenutnoNajvecegX, "G6") & " s"
+        Me.txtRezultati.Text = tekst.ToString() & najveci
+
+        ' The graph is an image, so it survives a repaint of the picture box and can be saved. The
+        ' time span fills the width and the largest |x| takes four tenths of the height above and
+        ' below the time axis; a response that stays zero lies on the axis.
+        Dim sirina As Integer = Me.pctGrafik.ClientSize.Width
+        Dim visina As Integer = Me.pctGrafik.ClientSize.Height
+        Dim razmera As Double = 0.0
+        If Ulaz.trenutnoNajveciX > 0 Then razmera = 0.4 * visina / Ulaz.trenutnoNajveciX
+        Dim tacke(brojKoraka) As PointF
+        For i As Integer = 0 To brojKoraka
+            tacke(i) = New PointF(CSng(i * inkrement / ukupnoVreme * (sirina - 1)), CSng(visina / 2 - x(i) * razmera))
+        Next
+        Dim slika As New Bitmap(sirina, visina)
+        Dim g As Graphics = Graphics.FromImage(slika)
+        g.Clear(Color.White)
+        g.DrawLine(Pens.Black, 0, visina \ 2, sirina, visina \ 2)
+        g.DrawLines(Pens.Blue, tacke)
+        g.DrawString(najveci, Me.Font, Brushes.Black, 4, 4)
+        g.Dispose()
+        Me.pctGrafik.Image = slika
+        Me.mnuSnimiGrafik.Enabled = True
+    End Sub
+
+    ''' <summary>
     ''' This checks all nine inputs and reports the outcome through Ulaz.odgovorTextualnihPolja.
     ''' Total time and step must both be positive, and the total must be strictly greater than the
     ''' step: 100 and 0.1 pass, while 0.1 and 0.1 fail. Mass and stiffness must be positive.
