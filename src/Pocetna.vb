@@ -242,13 +242,13 @@ Partial Public Class Pocetna
                 Me.txtInkrementVremena.Enabled = False
 
                 Me.OpenFileDialog1.Filter = "SDOF (*.sdof)|*.sdof"
-                Me.OpenFileDialog1.ShowDialog()
+                If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Me.OpenFileDialog1.FileName = ""
 
                 Dim dodatniTekst As String
                 dodatniTekst = ""
 
-                ' An empty file name leaves the block without reading anything. Exit Try still
-                ' runs the Finally block.
+                ' Cancel empties the file name, and an empty file name leaves the block without
+                ' reading anything. Exit Try still runs the Finally block.
                 Try
                     '
                     If Me.OpenFileDialog1.FileName = "" Then
@@ -315,7 +315,7 @@ Partial Public Class Pocetna
                 Me.SaveFileDialog1.Filter = "SDOF (*.sdof)|*.sdof"
                 ' This is the suggested name shown in the dialog, and the user can change it.
                 Me.SaveFileDialog1.FileName = "Proracun 01"
-                Me.SaveFileDialog1.ShowDialog()
+                If Me.SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Me.SaveFileDialog1.FileName = ""
 
                 Try
 
@@ -382,7 +382,7 @@ Partial Public Class Pocetna
                 ' This writes whatever txtRezultati currently shows. No calculation is run here.
                 Me.SaveFileDialog1.Filter = "Textualna datoteka (*.txt)|*.txt"
                 Me.SaveFileDialog1.FileName = "Rezultati proracuna 01"
-                Me.SaveFileDialog1.ShowDialog()
+                If Me.SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Me.SaveFileDialog1.FileName = ""
 
                 Try
 
@@ -438,14 +438,14 @@ Partial Public Class Pocetna
 
                 Me.SaveFileDialog1.Filter = "JPG (*.jpg)|*.jpg | JPEG (*.jpeg)|*.jpeg"
                 Me.SaveFileDialog1.FileName = "Grafik 01"
-                Me.SaveFileDialog1.ShowDialog()
+                If Me.SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Me.SaveFileDialog1.FileName = ""
 
                 Try
 
                     If Me.SaveFileDialog1.FileName = "" Then
                         Exit Try
                     Else
-                        Me.pctGrafik.Image.Save(Me.SaveFileDialog1.FileName)
+                        Me.pctGrafik.Image.Save(Me.SaveFileDialog1.FileName, Imaging.ImageFormat.Jpeg)
                     End If
 
                 Catch
