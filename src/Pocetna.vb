@@ -153,13 +153,14 @@ Partial Public Class Pocetna
         Ulaz.vremeTrenutnoNajvecegX = 0.0
         For i As Integer = 0 To brojKoraka
             Dim t As Double = i * inkrement
+            Dim ustaljeni As Double = amplituda * Math.Sin(omegaSile * t - fi)
             Select Case rezim
                 Case 1
-                    x(i) = prolazni(t) + amplituda * Math.Sin(omegaSile * t - fi)
+                    x(i) = prolazni(t) + ustaljeni
                 Case 2
                     x(i) = prolazni(t)
                 Case Else
-                    x(i) = amplituda * Math.Sin(omegaSile * t - fi)
+                    x(i) = ustaljeni
             End Select
             If Math.Abs(x(i)) > Ulaz.trenutnoNajveciX Then
                 Ulaz.trenutnoNajveciX = Math.Abs(x(i))
