@@ -359,7 +359,7 @@ Partial Class Pocetna
         '
         Me.mnuExit.Index = 5
         Me.mnuExit.Name = "mnuExit"
-        Me.mnuExit.Shortcut = System.Windows.Forms.Shortcut.CtrlX
+        Me.mnuExit.Shortcut = System.Windows.Forms.Shortcut.CtrlQ
         Me.mnuExit.Text = "E&xit"
         '
         'mnuProracun

@@ -215,7 +215,9 @@ Partial Public Class Pocetna
         Else
             ' The plot area is cleared before the message, so no old curve stays next to invalid
             ' inputs.
-            Me.pctGrafik.CreateGraphics.Clear(Color.White)
+            Using grafika As Graphics = Me.pctGrafik.CreateGraphics
+                grafika.Clear(Color.White)
+            End Using
             MessageBox.Show("Greska u unosu podataka vezanih za pocetne podatke proracuna!", "Greska!")
             Ulaz.odgovorTextualnihPolja = False
         End If
@@ -270,6 +272,7 @@ Partial Public Class Pocetna
                     FileClose(1)
                     '
                 Catch
+                    MessageBox.Show("Greska pri citanju datoteke!", "Greska!")
 
                 Finally
                     Me.txtMasa.Enabled = True
@@ -287,7 +290,9 @@ Partial Public Class Pocetna
                 End Try
 
             Else
-                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+                Using grafika As Graphics = Me.pctGrafik.CreateGraphics
+                    grafika.Clear(Color.White)
+                End Using
             End If
 
         Catch
@@ -340,6 +345,7 @@ Partial Public Class Pocetna
                     FileClose(1)
 
                 Catch
+                    MessageBox.Show("Greska pri snimanju datoteke!", "Greska!")
 
                 Finally
                     Me.txtMasa.Enabled = True
@@ -355,7 +361,9 @@ Partial Public Class Pocetna
                 End Try
 
             Else
-                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+                Using grafika As Graphics = Me.pctGrafik.CreateGraphics
+                    grafika.Clear(Color.White)
+                End Using
             End If
 
         Catch
@@ -397,6 +405,7 @@ Partial Public Class Pocetna
                     FileClose(1)
 
                 Catch
+                    MessageBox.Show("Greska pri snimanju datoteke!", "Greska!")
 
                 Finally
                     Me.txtMasa.Enabled = True
@@ -412,7 +421,9 @@ Partial Public Class Pocetna
                 End Try
 
             Else
-                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+                Using grafika As Graphics = Me.pctGrafik.CreateGraphics
+                    grafika.Clear(Color.White)
+                End Using
             End If
 
         Catch
@@ -450,6 +461,7 @@ Partial Public Class Pocetna
                     End If
 
                 Catch
+                    MessageBox.Show("Greska pri snimanju datoteke!", "Greska!")
 
                 Finally
                     Me.txtMasa.Enabled = True
@@ -464,7 +476,9 @@ Partial Public Class Pocetna
                 End Try
 
             Else
-                Me.pctGrafik.CreateGraphics.Clear(Color.White)
+                Using grafika As Graphics = Me.pctGrafik.CreateGraphics
+                    grafika.Clear(Color.White)
+                End Using
             End If
 
         Catch
