@@ -104,7 +104,10 @@ Partial Public Class Pocetna
             & vbTab & Me.txtOmegaSile.Text & vbTab & Me.txtUkupnoVreme.Text & vbTab & Me.txtInkrementVremena.Text
         If unos = neispravniUnos Then Exit Sub
         Ulaz.kontrola = rezim
+        ' Every repaint draws a new Bitmap, so the one it replaces is released here.
+        Dim staraSlika As Image = Me.pctGrafik.Image
         Me.pctGrafik.Image = Nothing
+        If staraSlika IsNot Nothing Then staraSlika.Dispose()
         neispravniUnos = unos
         Me.uzimanjePodatakaIzTextualnihPolja(Ulaz.odgovorTextualnihPolja)
         If Ulaz.odgovorTextualnihPolja = False Then Exit Sub
