@@ -14,32 +14,21 @@ Public Class ProracunTests
         Return forma
     End Function
 
-    <Fact>
-    Public Sub UkupniOdgovorCrtaGrafikINajveciPomeraj()
+    ''' <summary>
+    ''' Items 0, 1 and 2 of the Proracun menu draw the total, transient and steady-state response.
+    ''' </summary>
+    <Theory>
+    <InlineData(0, 0.42283, 0.8)>
+    <InlineData(1, 0.37816, 0.7)>
+    <InlineData(2, 0.07498, 93.3)>
+    Public Sub OdgovorCrtaGrafikINajveciPomeraj(ByVal stavka As Integer, ByVal najveciX As Double, ByVal vreme As Double)
         Using forma As Pocetna = NovaForma()
-            forma.mnuGrafikUkupnogOdgovora.PerformClick()
-            Assert.Equal(0.42283, Ulaz.trenutnoNajveciX, 5)
-            Assert.Equal(0.8, Ulaz.vremeTrenutnoNajvecegX, 9)
-            Assert.Equal(1, Ulaz.kontrola)
+            forma.mnuProracun.MenuItems(stavka).PerformClick()
+            Assert.Equal(najveciX, Ulaz.trenutnoNajveciX, 5)
+            Assert.Equal(vreme, Ulaz.vremeTrenutnoNajvecegX, 9)
+            Assert.Equal(stavka + 1, Ulaz.kontrola)
             Assert.NotNull(forma.pctGrafik.Image)
             Assert.True(forma.mnuSnimiGrafik.Enabled)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ProlazniOdgovor()
-        Using forma As Pocetna = NovaForma()
-            forma.mnuGrafikProlaznogOdgovora.PerformClick()
-            Assert.Equal(0.37816, Ulaz.trenutnoNajveciX, 5)
-            Assert.Equal(0.7, Ulaz.vremeTrenutnoNajvecegX, 9)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub UstaljeniOdgovorImaAmplitudu()
-        Using forma As Pocetna = NovaForma()
-            forma.mnuGrafikUstaljenogOdgovora.PerformClick()
-            Assert.Equal(0.07498, Ulaz.trenutnoNajveciX, 5)
         End Using
     End Sub
 
