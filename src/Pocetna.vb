@@ -250,9 +250,6 @@ Partial Public Class Pocetna
                 Me.OpenFileDialog1.Filter = "SDOF (*.sdof)|*.sdof"
                 If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Me.OpenFileDialog1.FileName = ""
 
-                Dim dodatniTekst As String
-                dodatniTekst = ""
-
                 ' Cancel empties the file name, and an empty file name leaves the block without
                 ' reading anything. Exit Try still runs the Finally block.
                 Try
